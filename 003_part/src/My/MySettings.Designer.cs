@@ -61,3 +61,19 @@ namespace プロジェクト例_着陸_.My
         }
     }
 }
+
+namespace プロジェクト例_着陸_.My
+{
+    [DebuggerNonUserCode(), CompilerGenerated()]
+    internal static class MySettingsProperty
+    {
+        [System.ComponentModel.Design.HelpKeyword("My.Settings")]
+        internal static MySettings Settings
+        {
+            get
+            {
+                return MySettings.Default;
+            }
+        }
+    }
+}
