@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-Imports プロジェクト例_お釣り_
-
 Public Class Form1Tests
 
     <Fact>
