@@ -2,36 +2,34 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim hensu1 As Integer
+        Dim kingaku As Integer
         Dim nokori As Integer
-        Dim nokori2 As Integer
 
-        Dim gokaku As Integer
-        Dim grokaku As Integer
-        Dim goryokaku As Integer
+        Dim gojuen As Integer
+        Dim juen As Integer
+        Dim goen As Integer
 
         ' CInt throws on non-numeric text, such as the initial prompt.
-        hensu1 = CInt(TextBox1.Text)
+        kingaku = CInt(TextBox1.Text)
 
         ' E.g. 38 leaves 62: one 50, one 10, no 5, two 1 coins.
-        nokori = 100 - hensu1
+        nokori = 100 - kingaku
 
         ' Largest coin first, so each remainder stays below the coin just used.
-        gokaku = CInt(nokori) \ 50
-        nokori = nokori - (gokaku * 50)
-        Label2.Text = CStr(gokaku)
+        gojuen = nokori \ 50
+        nokori = nokori - (gojuen * 50)
+        Label2.Text = CStr(gojuen)
 
 
-        grokaku = nokori \ 10
-        nokori = nokori - (grokaku * 10)
-        Label4.Text = CStr(grokaku)
+        juen = nokori \ 10
+        nokori = nokori - (juen * 10)
+        Label4.Text = CStr(juen)
 
-        goryokaku = nokori \ 5
-        nokori = nokori - (goryokaku * 5)
-        Label6.Text = CStr(goryokaku)
+        goen = nokori \ 5
+        nokori = nokori - (goen * 5)
+        Label6.Text = CStr(goen)
 
-        nokori2 = nokori
-        Label8.Text = CStr(nokori2)
+        Label8.Text = CStr(nokori)
 
     End Sub
 
