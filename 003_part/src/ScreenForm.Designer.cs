@@ -132,12 +132,11 @@ namespace プロジェクト例_着陸_
             [DebuggerNonUserCode()]
             set
             {
-                EventHandler value2 = ShipMotion_Tick;
                 if (_MotionTimer != null)
-                    _MotionTimer.Tick -= value2;
+                    _MotionTimer.Tick -= ShipMotion_Tick;
                 _MotionTimer = value;
                 if (_MotionTimer != null)
-                    _MotionTimer.Tick += value2;
+                    _MotionTimer.Tick += ShipMotion_Tick;
             }
         }
 
@@ -173,19 +172,17 @@ namespace プロジェクト例_着陸_
             [DebuggerNonUserCode()]
             set
             {
-                MouseEventHandler value2 = EngineButton_MouseDown;
-                MouseEventHandler value3 = EngineButton_MouseUp;
                 if (_EngineButton != null)
                 {
-                    _EngineButton.MouseDown -= value2;
-                    _EngineButton.MouseUp -= value3;
+                    _EngineButton.MouseDown -= EngineButton_MouseDown;
+                    _EngineButton.MouseUp -= EngineButton_MouseUp;
                 }
 
                 _EngineButton = value;
                 if (_EngineButton != null)
                 {
-                    _EngineButton.MouseDown += value2;
-                    _EngineButton.MouseUp += value3;
+                    _EngineButton.MouseDown += EngineButton_MouseDown;
+                    _EngineButton.MouseUp += EngineButton_MouseUp;
                 }
             }
         }
@@ -222,12 +219,11 @@ namespace プロジェクト例_着陸_
             [DebuggerNonUserCode()]
             set
             {
-                EventHandler value2 = StartButton_Click;
                 if (_StartButton != null)
-                    _StartButton.Click -= value2;
+                    _StartButton.Click -= StartButton_Click;
                 _StartButton = value;
                 if (_StartButton != null)
-                    _StartButton.Click += value2;
+                    _StartButton.Click += StartButton_Click;
             }
         }
 
@@ -245,12 +241,11 @@ namespace プロジェクト例_着陸_
             [DebuggerNonUserCode()]
             set
             {
-                EventHandler value2 = StatusLabel_Click;
                 if (_StatusLabel != null)
-                    _StatusLabel.Click -= value2;
+                    _StatusLabel.Click -= StatusLabel_Click;
                 _StatusLabel = value;
                 if (_StatusLabel != null)
-                    _StatusLabel.Click += value2;
+                    _StatusLabel.Click += StatusLabel_Click;
             }
         }
     }

@@ -22,7 +22,7 @@ namespace プロジェクト例_着陸_.My
 
         static MySettings defaultInstance = (MySettings)Synchronized(new MySettings());
 
-        static object addedHandlerLockObject = RuntimeHelpers.GetObjectValue(new object());
+        static object addedHandlerLockObject = new object();
 
         [DebuggerNonUserCode()]
         public MySettings()
@@ -42,21 +42,19 @@ namespace プロジェクト例_着陸_.My
         {
             get
             {
+                if (!addedHandler)
                 {
-                    if (!addedHandler)
+                    lock (addedHandlerLockObject)
                     {
-                        lock (addedHandlerLockObject)
+                        if (!addedHandler)
                         {
-                            if (!addedHandler)
-                            {
-                                MyProject.Application.Shutdown += AutoSaveSettings;
-                                addedHandler = true;
-                            }
+                            MyProject.Application.Shutdown += AutoSaveSettings;
+                            addedHandler = true;
                         }
                     }
-
-                    return defaultInstance;
                 }
+
+                return defaultInstance;
             }
         }
     }
